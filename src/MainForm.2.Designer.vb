@@ -1,0 +1,54 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents JudA1Box As ComboBox
+    Friend WithEvents JudA2Box As ComboBox
+    Friend WithEvents JudA3Box As ComboBox
+    Friend WithEvents JudA4Box As ComboBox
+    Friend WithEvents JudA5Box As ComboBox
+    Friend WithEvents JudA6Box As ComboBox
+    Friend WithEvents JudA7Box As ComboBox
+    Friend WithEvents JudA8Box As ComboBox
+    Friend WithEvents JudA9Box As ComboBox
+    Friend WithEvents JudB1Box As ComboBox
+    Friend WithEvents JudB2Box As ComboBox
+    Friend WithEvents JudB3Box As ComboBox
+    Friend WithEvents JudB4Box As ComboBox
+    Friend WithEvents JudB5Box As ComboBox
+    Friend WithEvents JudB6Box As ComboBox
+    Friend WithEvents JudB7Box As ComboBox
+    Friend WithEvents JudB8Box As ComboBox
+    Friend WithEvents JudB9Box As ComboBox
+    Friend WithEvents JudC1Box As ComboBox
+    Friend WithEvents JudC2Box As ComboBox
+    Friend WithEvents JudC3Box As ComboBox
+    Friend WithEvents JudC4Box As ComboBox
+    Friend WithEvents JudC5Box As ComboBox
+    Friend WithEvents JudC6Box As ComboBox
+    Friend WithEvents JudC7Box As ComboBox
+    Friend WithEvents JudC8Box As ComboBox
+    Friend WithEvents JudC9Box As ComboBox
+    Friend WithEvents PlacementLbl As Label
+    Friend WithEvents ContestantLbl As Label
+    Friend WithEvents JudgeALbl As Label
+    Friend WithEvents JudgeBLbl As Label
+    Friend WithEvents JudgeCLbl As Label
+    Friend WithEvents SumRanksLbl As Label
+    Friend WithEvents DiagnoticsLbl As Label
+    Friend WithEvents OneLbl As Label
+    Friend WithEvents TwoLbl As Label
+    Friend WithEvents ThreeLbl As Label
+    Friend WithEvents FourLbl As Label
+    Friend WithEvents FiveLbl As Label
+    Friend WithEvents SixLbl As Label
+    Friend WithEvents SevenLbl As Label
+    Friend WithEvents EightLbl As Label
+    Friend WithEvents NineLbl As Label
+    Friend WithEvents DqCkBox1 As CheckBox
+    Friend WithEvents DqCkBox2 As CheckBox
+    Friend WithEvents DqCkBox3 As CheckBox
+    Friend WithEvents DqCkBox4 As CheckBox
+    Friend WithEvents DqCkBox5 As CheckBox
+    Friend WithEvents DqCkBox6 As CheckBox
+    Friend WithEvents DqCkBox7 As CheckBox
+End Class
