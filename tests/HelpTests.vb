@@ -4,7 +4,8 @@ Public Class HelpTests
         Dim pages = {"Introduction", "Check if Disqualified", "Validate ", "Unsequential Ranking", "Calculate", "decision values", "Diagnostics", "0T-S"}
         Using f = Sheet.Open()
             For i = 0 To pages.Length - 1 Step 2
-                Dim item = f.HelpToolStripMenuItem.DropDownItems.Cast(Of ToolStripItem)().Single(Function(x) x.Text = pages(i))
+                Dim name = pages(i)
+                Dim item = f.HelpToolStripMenuItem.DropDownItems.Cast(Of ToolStripItem)().Single(Function(x) x.Text = name)
                 Dim shown As Form = Nothing, text As String = Nothing
                 Sheet.WhileModal(f, AddressOf item.PerformClick, Sub(page)
                                                                      shown = page
