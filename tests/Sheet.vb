@@ -23,11 +23,12 @@ Module Sheet
 
     ''' <summary>Each row gives judges A, B and C one character each, as "123" or "NNN"; a "*" after them ticks Dq.</summary>
     Sub Enter(f As Talktab30.MainForm, ParamArray rows() As String)
+        Dim ranks = RankBoxes(f), dqs = DqBoxes(f)
         For r = 0 To rows.Length - 1
             For j = 0 To 2
-                RankBoxes(f)(r)(j).SelectedItem = rows(r)(j).ToString()
+                ranks(r)(j).SelectedItem = rows(r)(j).ToString()
             Next
-            If rows(r).EndsWith("*") Then DqBoxes(f)(r).Checked = True
+            If rows(r).EndsWith("*") Then dqs(r).Checked = True
         Next
     End Sub
 
