@@ -207,6 +207,7 @@ Partial Public Class MainForm
             Diag(TIE(1)) = Diag(TIE(1)) & "D"
         End If
         If Jud4TDec(1) = Jud4TDec(2) Then
+            P = P + 1
             TwoWayTie()
         End If
     End Sub
