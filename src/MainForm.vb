@@ -105,7 +105,7 @@ Partial Public Class MainForm
 	''' </summary>
 	Private Dq(9) As Boolean              'Array for Dqs	0=OK, 1=DQ:	Dq(0) Index match to Diag(0) for Listing Purpose
 	
-	Private DqCount As Integer		' total count of DqCk3oxes checked
+	Private DqCount As Integer		' total count of DqCkBoxes checked
    
 	'These keep state if user messed with recorder sheet
 	Private JudAStr(9) As String			'Store Textbox value as string
