@@ -158,8 +158,8 @@ End Sub
 ''' </summary>
 Sub ValidateRanks()
 
-    Dim BadRank As Byte, NoShowWithRank As Byte, FoundFirst As Boolean, i As Byte, j As Byte, k As Byte, t As Byte
-    Dim p As Byte, q As Byte, DqNa As Byte, m As Byte, n As Byte, o As Byte, DrPl As Byte, DupR As Char
+    Dim BadRank As Byte, NoShowWithRank As Byte, FoundFirst As Boolean, j As Byte, k As Byte, t As Byte
+    Dim p As Byte, q As Byte, DqNa As Byte, DrPl As Byte, DupR As Char
     Dim MissJ As Char, MissK As Char, MissL As Char
 
     ' This is cleared first so a failure from an earlier run does not carry over.
