@@ -100,7 +100,7 @@ Partial Public Class MainForm
             Next D
             If MIN <> 10 Then Exit For
         Next Y
-        For Y = 1 To 9
+        For Y = 1 To MaxFoes
             TIE(Y) = 10
         Next Y
         FT = 0
@@ -137,7 +137,7 @@ Partial Public Class MainForm
             Next Y
             ' Every group member is already placed, so this pass has nothing to award.
             If MIN = 10 Then Continue For
-            For Y = 1 To 9
+            For Y = 1 To MaxFoes
                 TIE(Y) = 10
             Next Y
             ' P is the For counter of the outer loop in CalculateRanks. Raising it here also
@@ -166,11 +166,11 @@ Partial Public Class MainForm
         ' The "D" format gives the long date pattern of the current culture.
         UILDateNowLbl.Text = System.DateTime.Now.ToString("D")
         UILDate = UILDateNowLbl.Text
-        For K = 1 To 9
+        For K = 1 To MaxFoes
             Draw(K) = False
         Next K
 
-        For K = 1 To 9
+        For K = 1 To MaxFoes
             Tot(K) = 0
             Total(K) = "   "
             ' A contestant whose three ranks are all "0" or who has any "N" gets a blank total and
@@ -198,7 +198,7 @@ Partial Public Class MainForm
         Tot(10) = 0
         Total(10) = "   "
 
-        For K = 1 To 9
+        For K = 1 To MaxFoes
             PL(K) = 0
             PLT(K) = "      "
             If JudAChr(K) = "N" Or JudBChr(K) = "N" Or JudCChr(K) = "N" Then PL(K) = 10
@@ -209,7 +209,7 @@ Partial Public Class MainForm
         PL(10) = 13
         PLT(10) = "      "
 
-        For h = 1 To 9
+        For h = 1 To MaxFoes
             Diag(h) = " "
         Next h
 
@@ -219,11 +219,11 @@ Partial Public Class MainForm
             ' Stays 1 unless some unplaced contestant reaches a majority below, which selects
             ' placing by sums.
             FLAGSUM = 1
-            For I = 1 To 9
+            For I = 1 To MaxFoes
                 MAJ(I) = 10
             Next I
 
-            For h = 1 To 9
+            For h = 1 To MaxFoes
                 ' Entries already longer than the three-character "nP-" prefix carry a tie code
                 ' and are kept. Shorter ones are overwritten with the current place prefix.
                 If Len(Diag(h)) >= 4 Then GoTo 85

@@ -9,11 +9,11 @@ Partial Public Class MainForm
 
         Dim Bump As Integer = 0
 
-        For CR = 1 To 9
+        For CR = 1 To MaxFoes
             Dim FIRSTB As Integer = 0                   'First bumped from
             Dim TB As Integer = 0                       'Tied situation before initial bump?
             Dim TIN As Integer = 0                      'Tie index number
-            For CT = 1 To 9
+            For CT = 1 To MaxFoes
                 ' Two disqualified contestants sharing a rank each add one to Bump, so the places
                 ' below them move up by two.
                 If PL(CT) = CR And Dq(CT) = True Then
@@ -46,7 +46,7 @@ Partial Public Class MainForm
             Next CT
             ' This count must follow the Dq pass, which blanks PLT for disqualified contestants. A
             ' two-way tie that loses one member to Dq therefore counts as 1 and is cleared below.
-            For CT = 1 To 9
+            For CT = 1 To MaxFoes
                 If PL(CT) = CR And PLT(CT) = " TIE  " Then
                     TB = TB + 1
                     TIN = CT
@@ -67,8 +67,8 @@ Partial Public Class MainForm
                 ' 5th, ranks 3 and 4 keep "3rd  2nd" and "4th  3rd", while 6th ends as "6th  4th".
                 ' Because CR ascends, the 5th-place Dq contestant's temporary "5th  4th" is
                 ' replaced by "5th  Dq" on its own pass.
-                For irank = FIRSTB To 9
-                    For CT = 1 To 9
+                For irank = FIRSTB To MaxFoes
+                    For CT = 1 To MaxFoes
                         If PL(CT) = irank Then
                             ' Combinations with no matching case, such as Bump above 8, leave
                             ' Place and PLPost unchanged.

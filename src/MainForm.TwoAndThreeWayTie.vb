@@ -314,7 +314,7 @@ Partial Public Class MainForm
     Sub ThreeWayTie()
         Dim K As Integer
         ' Clears scores from an earlier tie. This only covers entrant numbers 1 to 9.
-        For K = 1 To 9
+        For K = 1 To MaxFoes
             Plus(K) = 0
         Next K
         '----------Plus Values---------

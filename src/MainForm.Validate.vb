@@ -167,7 +167,7 @@ Sub ValidateRanks()
 
     'check for at least one rank
     FoundFirst = False
-    For t = 1 To 9
+    For t = 1 To MaxFoes
         If NumOne2Nine(JudANum(t)) Or NumOne2Nine(JudBNum(t)) Or NumOne2Nine(JudCNum(t)) Then
             FoundFirst = True
         End If
@@ -180,7 +180,7 @@ Sub ValidateRanks()
 
     'Check for Zero Rank
     BadRank = 0
-    For t = 1 To 9
+    For t = 1 To MaxFoes
         ' A row of three "0" entries means no contestant and is skipped. Rows with any "N" are
         ' checked by the no-show test below.
         If JudAChr(t) = "0" And JudBChr(t) = "0" And JudCChr(t) = "0" Then Continue For
@@ -199,9 +199,9 @@ Sub ValidateRanks()
 
     'Check for duplicate rank
     DupR = "0"
-    For t = 1 To 9
+    For t = 1 To MaxFoes
         ' The skip tests below depend only on t, so Continue For skips every k for that row.
-        For k = 1 To 9
+        For k = 1 To MaxFoes
             If DupR <> "0" Then Exit For
             If JudAChr(t) = "0" And JudBChr(t) = "0" And JudCChr(t) = "0" Then Continue For
             If JudAChr(t) = "N" Or JudBChr(t) = "N" Or JudCChr(t) = "N" Then Continue For
@@ -231,7 +231,7 @@ Sub ValidateRanks()
     'Check for No show with ranking
     NoShowWithRank = 0
     ' A no-show row passes only if no other judge gave it a rank from 1 to 9.
-    For t = 1 To 9
+    For t = 1 To MaxFoes
         If JudAChr(t) = "N" And NumOne2Nine(JudBNum(t)) = True Then
             NoShowWithRank = t
             Exit For
@@ -269,7 +269,7 @@ Sub ValidateRanks()
     p = 0
     ' The count of contestants ranked 1 to 9 by Judge A sets the highest rank that all three
     ' judges must use.
-    For t = 1 To 9
+    For t = 1 To MaxFoes
         If NumOne2Nine(JudANum(t)) Then p = p + 1
     Next t
 
@@ -277,7 +277,7 @@ Sub ValidateRanks()
     ' above, this means each judge used exactly 1 to p.
     For t = 1 To p
         MissJ = "A" : MissK = "B" : MissL = "C"
-        For j = 1 To 9
+        For j = 1 To MaxFoes
             If JudANum(j) = t Then MissJ = " "
             If JudBNum(j) = t Then MissK = " "
             If JudCNum(j) = t Then MissL = " "
@@ -297,7 +297,7 @@ Sub ValidateRanks()
     'Check For Zero Rank given across all Judges
     DrPl = 0
     DqNa = 0
-    For t = 1 To 9
+    For t = 1 To MaxFoes
         If JudAChr(t) = "N" Or JudBChr(t) = "N" Or JudCChr(t) = "N" Then DrPl = DrPl + 1
     Next t
 
@@ -351,7 +351,7 @@ End Sub
 ''' </summary>
 Sub DisplayPlaces()
 
-    For i As Integer = 1 To 9
+    For i As Integer = 1 To MaxFoes
         Select Case PL(i)
             Case 0 : Place(i) = "       " : PLPost(i) = "       "
             Case 1 : If DqCount = 0 Then Place(i) = "1st    " Else Place(i) = "1st  1st"
