@@ -473,21 +473,13 @@ Partial Public Class MainForm
 
         'Prepare for display of counting sums of decision values
 
-        Jud4TReal(1) = Jud4TDec(1) / 100
-        Jud4TStr(1) = Jud4TReal(1).ToString("F")
-        Diag(TIE(1)) = Diag(TIE(1)) + Jud4TStr(1)
+        Diag(TIE(1)) = Diag(TIE(1)) + (Jud4TDec(1) / 100).ToString("F")
 
-        Jud4TReal(2) = Jud4TDec(2) / 100
-        Jud4TStr(2) = Jud4TReal(2).ToString("F")
-        Diag(TIE(2)) = Diag(TIE(2)) + Jud4TStr(2)
+        Diag(TIE(2)) = Diag(TIE(2)) + (Jud4TDec(2) / 100).ToString("F")
 
-        Jud4TReal(3) = Jud4TDec(3) / 100
-        Jud4TStr(3) = Jud4TReal(3).ToString("F")
-        Diag(TIE(3)) = Diag(TIE(3)) + Jud4TStr(3)
+        Diag(TIE(3)) = Diag(TIE(3)) + (Jud4TDec(3) / 100).ToString("F")
 
-        Jud4TReal(4) = Jud4TDec(4) / 100
-        Jud4TStr(4) = Jud4TReal(4).ToString("F")
-        Diag(TIE(4)) = Diag(TIE(4)) + Jud4TStr(4)
+        Diag(TIE(4)) = Diag(TIE(4)) + (Jud4TDec(4) / 100).ToString("F")
 
         'Pass highest decision value to 3 Way routine.
 

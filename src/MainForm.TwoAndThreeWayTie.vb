@@ -418,21 +418,13 @@ Partial Public Class MainForm
         Jud3TDec(3) = Jud3ADec(3) + Jud3BDec(3) + Jud3CDec(3)
 
         'Judges Tie Decimals - Numeric (A-B-C) to Decimal
-        'Judges Tie Decimals - BackTo Numeric String 
 
-        Jud3TReal(1) = Jud3TDec(1) / 100
-        'Decimal into a string
-        Jud3TStr(1) = Jud3TReal(1).ToString("F")
         ' The total is written to the note before the outcome letter. For example, a total of 245
         ' becomes 2.45. Format "F" uses the current culture's default decimal digits and
         ' separator.
-        Diag(TIE(1)) = Diag(TIE(1)) & Jud3TStr(1)
-        Jud3TReal(2) = Jud3TDec(2) / 100
-        Jud3TStr(2) = Jud3TReal(2).ToString("F")
-        Diag(TIE(2)) = Diag(TIE(2)) & Jud3TStr(2)
-        Jud3TReal(3) = Jud3TDec(3) / 100
-        Jud3TStr(3) = Jud3TReal(3).ToString("F")
-        Diag(TIE(3)) = Diag(TIE(3)) & Jud3TStr(3)
+        Diag(TIE(1)) = Diag(TIE(1)) & (Jud3TDec(1) / 100).ToString("F")
+        Diag(TIE(2)) = Diag(TIE(2)) & (Jud3TDec(2) / 100).ToString("F")
+        Diag(TIE(3)) = Diag(TIE(3)) & (Jud3TDec(3) / 100).ToString("F")
 
 
         'Order for Place Valued Tied through Decimal Values

@@ -188,8 +188,6 @@ Partial Public Class MainForm
 	Private Jud3BDec(3) As Integer		' Judge B Declamations [3 Judges]
 	Private Jud3CDec(3) As Integer		' Judge C Declamations [3 Judges]
 	Private Jud3TDec(3) As Integer		' Judge T Declamations [3 Judges]
-	Private Jud3TReal(3) As Double		' Judge T Declamations [3 Judges]
-	Private Jud3TStr(3) As String		' Judge T Declamations [3 Judges]
 	''' <summary>
 	''' A bound of 4 gives five slots, 0 to 4.
 	''' </summary>
@@ -197,8 +195,6 @@ Partial Public Class MainForm
 	Private Jud4BDec(4) As Integer		' Judge B Declamations [4 Judges]
 	Private Jud4CDec(4) As Integer		' Judge C Declamations [4 Judges]
 	Private Jud4TDec(4) As Integer		' Judge T Declamations [4 Judges]
-	Private Jud4TReal(4) As Double		' Judge T Declamations [4 Judges]
-	Private Jud4TStr(4) As String		' Judge T Declamations [4 Judges]
 	
 	''' <summary>
 	''' A bound of 4 gives five slots, 0 to 4.
