@@ -124,8 +124,8 @@ Partial Public Class MainForm
 	Private JudCChr(9) As Char
 	Private JudCNum(9) As Integer
 	
-	Private CR As Integer					'Count Round Number (Are You In Rounds (1...) or Semi-Final (2...))
-	Private CT As Integer					'Count Tourn (Is your Judge 3 or 4 days (3....) or (4....))
+	Private CR As Integer					'Count of ranked contestants; also a rank counter in BumpPlaces
+	Private CT As Integer					'Count of ranked contestants plus no-shows; also a contestant counter in BumpPlaces
 	
 	Private UILDate As String			'Tourn Start Date
 	Private UILEvent As String			'Event Number and Name
@@ -139,7 +139,7 @@ Partial Public Class MainForm
     ''' </summary>
     Private K As Integer
 	Private I As Integer				' Counter
-    Private h As Integer          'Represent of Dq Count
+    Private h As Integer          'Counter over the Diag rows
     
 	' Temp Storage and Sort Arrays
 	Private Total(10) As String			'total string i.e. "ADA"
